@@ -74,19 +74,16 @@ Public Class RGB2HexTests
 
     <Fact>
     Public Sub ClearEmptiesBothTabs()
-        frm.txtRed.Text = "1"
-        frm.txtGreen.Text = "2"
-        frm.txtBlue.Text = "3"
-        frm.btnConvert.PerformClick()
-        frm.tbcConverters.SelectedTab = frm.tbpHex2RGB
-        frm.txtHex2.Text = "#010203"
-        frm.btnConvert2.PerformClick()
+        Dim boxes = {frm.txtRed, frm.txtGreen, frm.txtBlue, frm.txtHex, frm.txtRed2, frm.txtGreen2, frm.txtBlue2, frm.txtHex2}
+        For Each box In boxes
+            box.Text = "1"
+        Next
+        frm.pnlProof.BackColor = Color.Red
+        frm.pnlProof2.BackColor = Color.Red
         frm.stbStatus.Text = "status"
 
         frm.MenuItem3.PerformClick()
-        For Each box In {frm.txtRed, frm.txtGreen, frm.txtBlue, frm.txtHex, frm.txtRed2, frm.txtGreen2, frm.txtBlue2, frm.txtHex2}
-            Assert.Equal("", box.Text)
-        Next
+        Assert.All(boxes, Sub(box) Assert.Equal("", box.Text))
         Assert.Equal("", frm.stbStatus.Text)
         Assert.Equal(SystemColors.Control, frm.pnlProof.BackColor)
         Assert.Equal(SystemColors.Control, frm.pnlProof2.BackColor)
