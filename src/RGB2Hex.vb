@@ -123,6 +123,7 @@ Partial Public Class RGB2Hex
                     strRedStatus = "OK"
                 End If
             Catch ex As Exception
+                strRedStatus = "Not OK"
             End Try
         Else
             strRedStatus = "Not OK"
@@ -138,6 +139,7 @@ Partial Public Class RGB2Hex
                     strGreenStatus = "OK"
                 End If
             Catch ex As Exception
+                strGreenStatus = "Not OK"
             End Try
         Else
             strGreenStatus = "Not OK"
@@ -153,6 +155,7 @@ Partial Public Class RGB2Hex
                     strBlueStatus = "OK"
                 End If
             Catch ex As Exception
+                strBlueStatus = "Not OK"
             End Try
         Else
             strBlueStatus = "Not OK"

@@ -32,6 +32,12 @@ Public Class RGB2HexTests
         frm.btnConvert.PerformClick()
         Assert.Equal(" Red, Blue values must be between 0 and 255", frm.stbStatus.Text)
         Assert.Equal("#FF0800", frm.txtHex.Text)
+
+        frm.txtRed.Text = "ab"
+        frm.txtGreen.Text = "1x"
+        frm.txtBlue.Text = "x"
+        frm.btnConvert.PerformClick()
+        Assert.Equal(" Red, Green, Blue values must be between 0 and 255", frm.stbStatus.Text)
     End Sub
 
     <Fact>
