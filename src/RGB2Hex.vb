@@ -47,10 +47,7 @@ Partial Public Class RGB2Hex
     ''' </summary>
     ''' -----------------------------------------------------------------------------
     Private Sub txtRed_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRed.KeyDown
-        'Declare variables
-        Dim strFirstEmptyBox As String
         If e.KeyCode = Keys.Enter Then
-            strFirstEmptyBox = ""
             ' Enter in any of the three RGB boxes comes here. Focus always goes to the first empty
             ' box in Red, Green, Blue order, whichever box had focus.
             If txtRed.Text = "" Then
@@ -239,13 +236,9 @@ Partial Public Class RGB2Hex
     ''' -----------------------------------------------------------------------------
     Private Sub btnConvert2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConvert2.Click
         'Dimension the variables
-        Dim strHex2RGBStatus As String = ""
+        Dim strHex2RGBStatus As String = "Not OK"
         Dim strHexCode3 As String = ""
-        Dim TextBoxHex As String = "Not OK"
 
-        If TextBoxHex = "Not OK" Then
-            strHex2RGBStatus = "Not OK"
-        End If
         'Check if the number of characters inserted into the Hex2 textbox is shorter than a required 6 digit hex code
         If txtHex2.Text.Length < 6 Then
             stbStatus.Text = "May enter a # symbol with 6 character hex value"
