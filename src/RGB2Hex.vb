@@ -237,7 +237,7 @@ Partial Public Class RGB2Hex
     Private Sub btnConvert2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConvert2.Click
         'Dimension the variables
         Dim strHex2RGBStatus As String = "Not OK"
-        Dim strHexCode3 As String = ""
+        Dim strHexCode As String = ""
 
         'Check if the number of characters inserted into the Hex2 textbox is shorter than a required 6 digit hex code
         If txtHex2.Text.Length < 6 Then
@@ -274,10 +274,10 @@ Partial Public Class RGB2Hex
                 'Code to determine 6 digit hex code with a #
                 If txtHex2.Text.Length = 7 Then
                     ' This skips the leading # and keeps the six digits that follow.
-                    strHexCode3 = txtHex2.Text.Substring(1, 6)
+                    strHexCode = txtHex2.Text.Substring(1, 6)
                 Else
                     'Code to determine 6 digit hex code without a #
-                    strHexCode3 = txtHex2.Text
+                    strHexCode = txtHex2.Text
                 End If
 
                 'Determine what 6 digit hex code has been inserted  into the Hex2 textbox, for the code to determine how to convert Hex to RGB
@@ -290,9 +290,9 @@ Partial Public Class RGB2Hex
                     ' 200. A pair can only give 0 to 255, which keeps FromArgb in range. A non-hex
                     ' pair throws partway through. Boxes filled before it keep their new values,
                     ' and the swatch is not changed.
-                    txtRed2.Text = CStr(CLng("&h" & strHexCode3.Substring(0, 2)))
-                    txtGreen2.Text = CStr(CLng("&h" & strHexCode3.Substring(2, 2)))
-                    txtBlue2.Text = CStr(CLng("&h" & strHexCode3.Substring(4, 2)))
+                    txtRed2.Text = CStr(CLng("&h" & strHexCode.Substring(0, 2)))
+                    txtGreen2.Text = CStr(CLng("&h" & strHexCode.Substring(2, 2)))
+                    txtBlue2.Text = CStr(CLng("&h" & strHexCode.Substring(4, 2)))
 
                     ' These boxes were just filled from two-digit hex pairs, so each CInt is in 0
                     ' to 255.
